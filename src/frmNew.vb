@@ -58,12 +58,12 @@ Public Class frmNew
         SetDefaults()
         SetControlState()
 
-        ' Any non-empty path compares greater than an empty string, so the browse button is
+        ' Any non-empty path compares greater than an empty string, so clearing is
         ' enabled only when a debug path is set.
         If txtDebugFile.Text > "" Then
-            btnDebugFile.Enabled = True
+            btnClear.Enabled = True
         Else
-            btnDebugFile.Enabled = False
+            btnClear.Enabled = False
         End If
 
         cmdOpen.Enabled = True
