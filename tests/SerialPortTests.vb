@@ -26,6 +26,13 @@ Public Class SerialPortTests
         monitor.WaitForExit(5000)
     End Sub
 
+    ' Shows the main window with the stand-in monitor's port chosen.
+    Private Shared Function OpenWindowOnMonitorPort() As frmNew
+        Dim form = OpenMainWindow()
+        Find(Of ComboBox)(form, "cboPort").SelectedItem = PortName
+        Return form
+    End Function
+
     Private Shared Sub OpenAndClose(ByVal form As frmNew)
         Find(Of Button)(form, "cmdOpen").PerformClick()
         Find(Of Button)(form, "cmdClose").PerformClick()
@@ -36,9 +43,8 @@ Public Class SerialPortTests
         Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
         Directory.CreateDirectory(folder)
         Dim monitor = StartMonitor()
-        Using form = OpenMainWindow()
+        Using form = OpenWindowOnMonitorPort()
             Dim display = Find(Of RichTextBox)(form, "rtbDisplay")
-            Find(Of ComboBox)(form, "cboPort").SelectedItem = PortName
             form.radio2.Checked = True
             ' The path as the form builds it from a chosen folder.
             form.txtDebugFile.Text = folder & "\cc_debug.txt"
@@ -61,8 +67,7 @@ Public Class SerialPortTests
     <Fact>
     Public Sub CloseLeavesBrowseOnAndClearFollowingThePath()
         Dim monitor = StartMonitor()
-        Using form = OpenMainWindow()
-            Find(Of ComboBox)(form, "cboPort").SelectedItem = PortName
+        Using form = OpenWindowOnMonitorPort()
             OpenAndClose(form)
             Assert.True(form.btnDebugFile.Enabled)
             Assert.False(form.btnClear.Enabled)
@@ -77,8 +82,7 @@ Public Class SerialPortTests
     <Fact>
     Public Sub OpenOnMissingPortLeavesItClosed()
         Dim monitor = StartMonitor()
-        Using form = OpenMainWindow()
-            Find(Of ComboBox)(form, "cboPort").SelectedItem = PortName
+        Using form = OpenWindowOnMonitorPort()
             StopMonitor(monitor)
             Dim open = Find(Of Button)(form, "cmdOpen")
             Assert.ThrowsAny(Of Exception)(Sub() open.PerformClick())
