@@ -33,7 +33,7 @@ Public Class frmNew
         cmdClose.Enabled = False
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The port list must be filled before SetDefaults selects its first entry.
         LoadValues()
         SetDefaults()
@@ -103,8 +103,8 @@ Public Class frmNew
 
     Private Sub btnDebugFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDebugFile.Click
 
-        Dim FolderBrowseDailog1 As New FolderBrowserDialog
-        With FolderBrowseDailog1
+        Dim FolderBrowserDialog1 As New FolderBrowserDialog
+        With FolderBrowserDialog1
             ' Desktop is the root folder in the dialog.
             .RootFolder = Environment.SpecialFolder.Desktop
             ' Select the Documents folder on entry.
