@@ -40,16 +40,13 @@ Public Class frmNew
         SetControlState()
 
         'wire up event handler for any unhandled exceptions    
-        Dim currentDomain As AppDomain = AppDomain.CurrentDomain
-        AddHandler currentDomain.UnhandledException, AddressOf MYExnHandler
+        AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf MYExnHandler
 
         'wire up event handler for any unhandled thread exceptions    
         AddHandler Application.ThreadException, AddressOf MYThreadHandler
 
         'change version label
-        Dim version As String
-        version = "v" & My.Application.Info.Version.ToString()
-        lblVersion.Text = version
+        lblVersion.Text = "v" & My.Application.Info.Version.ToString()
         lblVersion.ForeColor = Color.FromArgb(93, 93, 93)
     End Sub
 
